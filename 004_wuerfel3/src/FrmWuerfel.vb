@@ -1,0 +1,6 @@
+''' <summary>
+''' Partial class: the designer half creates and lays out its controls.
+''' </summary>
+Public Class FrmWuerfel
+
+End Class

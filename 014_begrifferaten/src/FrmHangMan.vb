@@ -1,0 +1,5 @@
+''' <summary>
+''' Code half of the form; the sixteen gallows pictures come from the designer file.
+''' </summary>
+Public Class FrmHangMan
+End Class
