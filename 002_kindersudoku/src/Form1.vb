@@ -55,4 +55,8 @@ Public Class Form1
 
     End Sub
 
+    Private Sub MnuSpiel_neu_Click(sender As Object, e As EventArgs) Handles MnuSpiel_neu.Click
+        BeginneEinNeuesSpiel()
+    End Sub
+
 End Class

@@ -60,19 +60,20 @@ Module ModKinder
         Dim intZahl As Integer
         Dim intIndex As Integer = 0
         With Form1
-            Dim BooAbbbruch As Boolean = False
+            booAbbruch = False
             .Lst1.Items.Clear()
             ZahlenZuruecksetzen()
             Do 'Zweite Reihe mit Zahlen füllen
                 intZahl = Zufallszahl(1, 5)
                 ' The first two cells of row two may not repeat the two numbers above them. A
-                ' number drawn and rejected here stays marked.
+                ' number drawn and rejected here is unmarked again.
                 If intZahl <> Convert.ToInt16(.Lst0.Items.Item(0)) And
                 intZahl <> Convert.ToInt16(.Lst0.Items.Item(1)) Then
                     booVorhanden(intZahl) = True
                     .Lst1.Items.Add($"{intZahl}")
                     Exit Do
                 End If
+                booVorhanden(intZahl) = False
             Loop While intIndex < 4
             ZahlEintragen(1)
 
@@ -93,7 +94,7 @@ Module ModKinder
                     Exit Do
                 End If
             Loop While intIndex < 4
-            If BooAbbbruch Then
+            If booAbbruch Then
                 MsgBox("Abbruch")
                 FuelleListe1()
             End If
