@@ -108,12 +108,10 @@ Module ModRaten
         Dim x As Integer
         Dim strGeraten As String 'Der zu erratende Begriff
         Dim intMaxBegriffe As Integer  'Maximale Anzahl Begriffe
-        ' Next excludes its upper bound, so with Count - 2 the index runs from 0 to Count - 3. For
-        ' example, 12 entries give 0 to 9, and the last two entries are never picked.
         Dim rndZufall As New Random 'Den zufälligen Begriff kreieren (in der Klasse Random !)
         With Form1
             'Max Eintrag
-            intMaxBegriffe = .LstAlle.Items.Count - 2
+            intMaxBegriffe = .LstAlle.Items.Count
             'Eine Zufällige Zahl ermitteln
             x = rndZufall.Next(0, intMaxBegriffe)
             'Damit den Text ermitteln
