@@ -1,0 +1,89 @@
+Imports schiebe_spiel
+
+Module T005_Schiebespiel
+    Private ReadOnly Property F As Form1
+        Get
+            Return schiebe_spiel.My.MyProject.Forms.Form1
+        End Get
+    End Property
+
+    Private Function Stein(intNr As Integer) As PictureBox
+        Return CType(modSchieben.AlleSteine(intNr), PictureBox)
+    End Function
+
+    Private Function Platz(intZelle As Integer) As Point
+        Return New Point(25 + 105 * (intZelle Mod 3), 40 + 105 * (intZelle \ 3))
+    End Function
+
+    Private Function Zellen() As List(Of Integer)
+        Return F.LstPositionen.Items.Cast(Of String)().Select(Function(s) CInt(s)).ToList()
+    End Function
+
+    Sub Start()
+        F.Show()
+        Erwarte(F.LblInfo.Text.StartsWith("Klicke auf >Neues Spiel<"), "Start-Text: " & F.LblInfo.Text)
+        Gleich("0", F.LblA.Text, "Zähler")
+        Gleich("Das Spiel beenden", Privat(Of ToolTip)(F, "Tipp").GetToolTip(F.CmdBeenden), "Tooltip")
+    End Sub
+
+    Sub NeuesSpiel()
+        For Each starte As Action In {Sub() F.CmdNeuesSpiel.PerformClick(), Sub() F.MnuSpielNeues.PerformClick()}
+            modSchieben.intVersuche = 5
+            ' Both are disabled during a game; the menu item starts the second one.
+            F.CmdNeuesSpiel.Enabled = True
+            F.MnuSpielNeues.Enabled = True
+            starte()
+            Dim z = Zellen()
+            Erwarte(z.Take(8).OrderBy(Function(n) n).SequenceEqual(Enumerable.Range(1, 8)) And z(8) = 0, "LstPositionen: " & String.Join(",", z))
+            For intZelle = 0 To 7
+                Gleich(Platz(intZelle), Stein(z(intZelle)).Location, $"Stein {z(intZelle)}")
+            Next
+            Gleich(0, modSchieben.intVersuche, "Zähler")
+            Erwarte(Not F.CmdNeuesSpiel.Enabled And Not F.MnuSpielNeues.Enabled, "Neues Spiel während des Spiels frei")
+        Next
+    End Sub
+
+    Sub SteinSchieben()
+        ' The empty cell is 8: the tile in cell 0 is far from it and stays.
+        Dim z = Zellen()
+        Klick(Stein(z(0)))
+        Erwarte(F.LblInfo.Text.EndsWith("kann nicht bewegt werden."), "Ferner Stein nicht abgelehnt: " & F.LblInfo.Text)
+        Gleich(Platz(0), Stein(z(0)).Location, "Ferner Stein bewegt")
+        Gleich(0, modSchieben.intVersuche, "Zähler nach abgelehntem Zug")
+        ' The tile in cell 5 borders it and moves down.
+        Klick(Stein(z(5)))
+        Gleich(Platz(8), Stein(z(5)).Location, "Nachbarstein nicht bewegt")
+        Gleich(z(5), Zellen()(8), "LstPositionen(8)")
+        Gleich(0, Zellen()(5), "LstPositionen(5)")
+        Gleich("1", F.LblA.Text, "Zähler")
+    End Sub
+
+    Sub Geloest()
+        ' One move from the solution: tile 8 in cell 8, the empty cell 7.
+        F.LstPositionen.Items.Clear()
+        For Each s In {"1", "2", "3", "4", "5", "6", "7", "0", "8"}
+            F.LstPositionen.Items.Add(s)
+        Next
+        Stein(8).Location = Platz(8)
+        modSchieben.intVersuche = 6
+        Dim texte = Dialoge(Sub() Klick(Stein(8)))
+        Gleich(Platz(7), Stein(8).Location, "Stein 8")
+        Erwarte(texte.Count = 1 AndAlso texte(0) = "Du hast 7 Versuche benötigt!", "Meldung: " & String.Join("|", texte))
+        Erwarte(F.CmdNeuesSpiel.Enabled And F.MnuSpielNeues.Enabled, "Neues Spiel nach dem Lösen gesperrt")
+        ' The board is locked until the next game.
+        Dim ort = Stein(5).Location
+        Klick(Stein(5))
+        Gleich(ort, Stein(5).Location, "Stein bewegt nach dem Lösen")
+    End Sub
+
+    Sub Spielanleitung()
+        PruefeDokument("schiebespiel.pdf", Application.StartupPath)
+        For Each oeffnen As Action In {Sub() Klick(F.picAnleitung), Sub() F.MnuInfoSpielanleitung.PerformClick(), Sub() TasteF1(F)}
+            Gleich(1, Dialoge(oeffnen).Count, "Meldung der Spielanleitung")
+        Next
+    End Sub
+
+    Sub Beenden()
+        PruefeBeenden(F, Sub() F.CmdBeenden.PerformClick(), Sub() F.MnuSpielBeenden.PerformClick())
+    End Sub
+End Module
