@@ -112,6 +112,19 @@ Module T014_Begrifferaten
         Neuer()
         Gleich("1", F.LblEnde.Text, "Runde im neuen Spiel")
         Gleich("200", F.LbLAlle.Text, "Punkte im neuen Spiel")
+        ' Every term of the list is asked, the last ones too.
+        Dim alle = F.LstAlle.Items.Cast(Of String)().ToList()
+        F.LstAlle.Items.Clear()
+        F.LstAlle.Items.AddRange({"ZEBRA", "KATZE"})
+        Dim gefragt As New HashSet(Of String)
+        For i = 1 To 40
+            F.CmdBegriff.Enabled = True
+            Neuer()
+            gefragt.Add(Begriff)
+        Next
+        F.LstAlle.Items.Clear()
+        F.LstAlle.Items.AddRange(alle.ToArray())
+        Erwarte(gefragt.SetEquals({"ZEBRA", "KATZE"}), "Gefragt: " & String.Join(",", gefragt))
     End Sub
 
     Sub Menue()
