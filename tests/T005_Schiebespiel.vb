@@ -74,6 +74,8 @@ Module T005_Schiebespiel
         Dim ort = Stein(5).Location
         Klick(Stein(5))
         Gleich(ort, Stein(5).Location, "Stein bewegt nach dem Lösen")
+        F.CmdNeuesSpiel.PerformClick()
+        Gleich("0", F.LblA.Text, "Zähler im neuen Spiel")
     End Sub
 
     Sub Spielanleitung()

@@ -54,6 +54,7 @@ Public Class Form1
         ' The counter is reset before the start positions are set, so the new game begins at zero
         ' moves.
         intVersuche = 0 'Versuchszähler auf 0 setzen
+        LblA.Text = "0"
 
         'Tastensperre aufheben
         booGesperrt = False
