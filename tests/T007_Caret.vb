@@ -82,6 +82,13 @@ Module T007_Caret
         Gleich(intTalon, CInt(F.LstOffen.Items(20)), "Platz 20")
         Erwarte(Platz(20).Image Is Bild(intTalon), "Talonkarte nicht gezeichnet")
         Gleich(intImTalon - 1, F.LstTalon.Items.Count, "Karten im Talon")
+        ' An empty Talon is hidden until the next game.
+        Do While F.LstTalon.Items.Count > 0
+            Klick(F.PicTalon)
+        Loop
+        Erwarte(Not F.PicTalon.Visible, "Leerer Talon sichtbar")
+        F.CmdNeu.PerformClick()
+        Erwarte(F.PicTalon.Visible, "Talon im neuen Spiel verborgen")
     End Sub
 
     Sub Spielanleitung()

@@ -50,6 +50,8 @@ Public Class Form1
 
         'Anzahl Stapel Restkarten zu Beginn: Null
         intStapelLeer = 0
+        'Der Talon ist wieder gefüllt
+        PicTalon.Visible = True
 
         'Kartenstapel mischen, Indizes auf Arrays setzen
         AlleKartenZiehen()
