@@ -182,9 +182,14 @@ Module Hilfen
         Erwarte(frm.IsDisposed, "Ja hat das Spiel nicht geschlossen")
     End Sub
 
-    ''' <summary>The instructions lie in the output folder, where the program is started from.</summary>
-    Public Sub PruefeDokument(strDatei As String, Optional strOrdner As String = Nothing)
-        Dim strPfad = IO.Path.Combine(If(strOrdner, Environment.CurrentDirectory), strDatei)
+    ''' <summary>
+    ''' The instructions lie where the game opens them (the working or the output folder). Mono
+    ''' hands no file to a viewer, so each way of opening them shows the game's error text.
+    ''' </summary>
+    Public Sub PruefeAnleitung(strPfad As String, ParamArray oeffnen() As Action)
         Erwarte(IO.File.Exists(strPfad) AndAlso New IO.FileInfo(strPfad).Length > 1000, "Anleitung fehlt: " & strPfad)
+        For Each oeffne In oeffnen
+            Gleich(1, Dialoge(oeffne).Count, "Meldung der Spielanleitung")
+        Next
     End Sub
 End Module

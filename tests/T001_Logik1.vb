@@ -76,11 +76,7 @@ Module T001_Logik1
     End Sub
 
     Sub Spielanleitung()
-        PruefeDokument("kartentauschen_2026.pdf")
-        ' Mono hands no file to a viewer: the game shows the error and goes on.
-        For Each oeffnen As Action In {Sub() F.CmdAnteitung.PerformClick(), Sub() F.MnuInfo_Anleitung.PerformClick(), Sub() TasteF1(F)}
-            Gleich(1, Dialoge(oeffnen).Count, "Meldung der Spielanleitung")
-        Next
+        PruefeAnleitung("kartentauschen_2026.pdf", Sub() F.CmdAnteitung.PerformClick(), Sub() F.MnuInfo_Anleitung.PerformClick(), Sub() TasteF1(F))
     End Sub
 
     Sub Informationen()

@@ -79,10 +79,8 @@ Module T005_Schiebespiel
     End Sub
 
     Sub Spielanleitung()
-        PruefeDokument("schiebespiel.pdf", Application.StartupPath)
-        For Each oeffnen As Action In {Sub() Klick(F.picAnleitung), Sub() F.MnuInfoSpielanleitung.PerformClick(), Sub() TasteF1(F)}
-            Gleich(1, Dialoge(oeffnen).Count, "Meldung der Spielanleitung")
-        Next
+        PruefeAnleitung(IO.Path.Combine(Application.StartupPath, "schiebespiel.pdf"),
+                        Sub() Klick(F.picAnleitung), Sub() F.MnuInfoSpielanleitung.PerformClick(), Sub() TasteF1(F))
     End Sub
 
     Sub Beenden()

@@ -92,10 +92,7 @@ Module T007_Caret
     End Sub
 
     Sub Spielanleitung()
-        PruefeDokument("caret_2026.pdf")
-        For Each oeffnen As Action In {Sub() F.CmdAnleitung.PerformClick(), Sub() F.MnuInfo_Anleitung.PerformClick(), Sub() TasteF1(F)}
-            Gleich(1, Dialoge(oeffnen).Count, "Meldung der Spielanleitung")
-        Next
+        PruefeAnleitung("caret_2026.pdf", Sub() F.CmdAnleitung.PerformClick(), Sub() F.MnuInfo_Anleitung.PerformClick(), Sub() TasteF1(F))
     End Sub
 
     Sub Informationen()

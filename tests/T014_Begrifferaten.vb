@@ -134,10 +134,7 @@ Module T014_Begrifferaten
         Erwarte(F.MnuSound_an.Checked And Not F.MnuSound_aus.Checked, "Sound an")
         Dim texte = Dialoge(Sub() F.MnuSpiel_neu.PerformClick())
         Erwarte(texte.Count = 1 AndAlso texte(0).StartsWith("Übung 12"), "Neues Spiel: " & String.Join("|", texte))
-        PruefeDokument("begrifferaten_2026.xps")
-        For Each oeffnen As Action In {Sub() F.MnuInfo_anleitung.PerformClick(), Sub() TasteF1(F)}
-            Gleich(1, Dialoge(oeffnen).Count, "Meldung der Spielanleitung")
-        Next
+        PruefeAnleitung("begrifferaten_2026.xps", Sub() F.MnuInfo_anleitung.PerformClick(), Sub() TasteF1(F))
         PruefeAbout(F.MnuInfo_allgemei)
     End Sub
 
