@@ -65,10 +65,10 @@ Module T007_Caret
         Gleich(intTalon, CInt(F.LstOffen.Items(20)), "Platz 20 aus dem Talon")
         Erwarte(Platz(2).Image Is Bild(intAmEnde) And Platz(20).Image Is Bild(intTalon), "Neue Karten nicht gezeichnet")
         ' With a card on the Stapel, place 20 is refilled from there first.
+        Lege(2, 7)
         Klick(F.PicTalon)
         Dim intStapel = CInt(F.LstStapel.Items(F.LstStapel.Items.Count - 1))
         intTalon = CInt(F.LstTalon.Items(0))
-        Lege(2, 7)
         Klick(F.PictureBox7)
         Gleich("2", CStr(F.LstAsse.Items(0)), "Karo-Ablage")
         Gleich(intStapel, CInt(F.LstOffen.Items(20)), "Platz 20 vom Stapel")

@@ -56,15 +56,16 @@ Module T014_Begrifferaten
         Erwarte(F.LstAlle.Items.Contains(Begriff), "Begriff nicht aus der Liste: " & Begriff)
         PruefeFelder(Begriff(0))
         Erwarte(Not Taste(Begriff(0)).Enabled And Not F.CmdBegriff.Enabled, "Tasten nach dem Begriff")
-        ' Level 1 shows the first, the last letter and every S.
+        ' Level 1 shows the first, the last letter and every S (a term of the list with an S inside).
         F.RadioButton1.Checked = True
-        Do
-            Dialoge(Sub()
-                        F.CmdBegriff.Enabled = True
-                        F.CmdBegriff.PerformClick()
-                    End Sub)
-        Loop Until Begriff.Contains("S") And Not Begriff.StartsWith("S") And Not Begriff.EndsWith("S")
-        PruefeFelder(Begriff(0) & Begriff.Last() & "S")
+        Dim alle = F.LstAlle.Items.Cast(Of String)().ToArray()
+        F.LstAlle.Items.Clear()
+        F.LstAlle.Items.Add("HAUSTIER")
+        F.CmdBegriff.Enabled = True
+        Neuer()
+        F.LstAlle.Items.Clear()
+        F.LstAlle.Items.AddRange(alle)
+        PruefeFelder("HRS")
         Erwarte(Not Taste("S").Enabled And Not Taste(Begriff.Last()).Enabled, "Tasten der Hinweise frei")
     End Sub
 
