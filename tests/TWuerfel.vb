@@ -56,6 +56,9 @@ Class TWuerfel
         Next
         Erwarte(Ctl(Of ListBox)("LstZahlen").Visible, "LstZahlen verborgen")
         Erwarte(Not Ctl(Of Button)("CmdNeu").Enabled, "Neue Runde beim Start frei")
+        ' Before the first roll a click leaves the dice in the cup.
+        Klick(Wuerfel(1))
+        PruefeBecher("Klick vor dem ersten Wurf")
     End Sub
 
     Sub Wuerfeln()

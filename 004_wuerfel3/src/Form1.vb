@@ -1,9 +1,9 @@
 Public Class Form1
     ''' <summary>
-    ''' True from the start of a roll until Timer2 fires; the picture click handlers ignore clicks
-    ''' meanwhile.
+    ''' True before the first roll and from the start of a roll until Timer2 fires; the picture
+    ''' click handlers ignore clicks meanwhile.
     ''' </summary>
-    Dim booGesperrt As Boolean
+    Dim booGesperrt As Boolean = True
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Bildobjekte in einer Zeichenfläche zusammenfassen
