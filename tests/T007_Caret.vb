@@ -82,13 +82,19 @@ Module T007_Caret
         Gleich(intTalon, CInt(F.LstOffen.Items(20)), "Platz 20")
         Erwarte(Platz(20).Image Is Bild(intTalon), "Talonkarte nicht gezeichnet")
         Gleich(intImTalon - 1, F.LstTalon.Items.Count, "Karten im Talon")
-        ' An empty Talon is hidden until the next game.
-        Do While F.LstTalon.Items.Count > 0
-            Klick(F.PicTalon)
-        Loop
-        Erwarte(Not F.PicTalon.Visible, "Leerer Talon sichtbar")
-        F.CmdNeu.PerformClick()
-        Erwarte(F.PicTalon.Visible, "Talon im neuen Spiel verborgen")
+        ' An empty Talon is hidden until the next game, which starts with an empty Stapel and
+        ' each card once.
+        For Each starte As Action In {Sub() F.CmdNeu.PerformClick(), Sub() F.MnuSpiel_Neu.PerformClick()}
+            Do While F.LstTalon.Items.Count > 0
+                Klick(F.PicTalon)
+            Loop
+            Erwarte(Not F.PicTalon.Visible, "Leerer Talon sichtbar")
+            starte()
+            Erwarte(F.PicTalon.Visible, "Talon im neuen Spiel verborgen")
+            Gleich(0, F.LstStapel.Items.Count, "Karten auf dem Stapel")
+            Dim alle = {F.LstOffen, F.LstTalon, F.LstAsse}.SelectMany(AddressOf Karten)
+            Erwarte(alle.OrderBy(Function(k) k).SequenceEqual(Enumerable.Range(1, 52)), "Nicht jede Karte genau einmal: " & String.Join(",", alle))
+        Next
     End Sub
 
     Sub Spielanleitung()

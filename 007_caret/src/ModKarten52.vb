@@ -64,6 +64,7 @@ Module ModKarten52
             'Listenfelder leeren
             .LstOffen.Items.Clear()
             .LstTalon.Items.Clear()
+            .LstStapel.Items.Clear()
             ' Es darf nur eine Karte der Farbe vorkommen
             booBereitsGezogen(0) = True
             booBereitsGezogen(13) = True
