@@ -36,6 +36,7 @@ Module Programm
             ("006 Vorschau", AddressOf T006_Finde25.Vorschau),
             ("006 Drei Quadrate", AddressOf T006_Finde25.DreiQuadrate),
             ("006 Spielstufen", AddressOf T006_Finde25.Spielstufen),
+            ("006 Spielstufe 2", AddressOf T006_Finde25.SpielstufeZwei),
             ("006 Informationen", AddressOf T006_Finde25.Informationen),
             ("007 Start", AddressOf T007_Caret.Start),
             ("007 Neues Spiel", AddressOf T007_Caret.NeuesSpiel),

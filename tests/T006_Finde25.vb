@@ -83,14 +83,52 @@ Module T006_Finde25
         Erwarte(texte.Count = 1 AndAlso texte(0).Contains("die erste Spielrunde erfolgreich beendet"), "Meldung: " & String.Join("|", texte))
         Gleich("Spielstu&fe 2", F.CmdNeu.Text, "CmdNeu")
         Erwarte(F.CmdNeu.Enabled, "Spielstufe 2 gesperrt")
+        ' A square left over from level 1 is clicked; level 2 does not count it.
+        Klick(Quadrat(Feld(12)))
         F.CmdNeu.PerformClick()
         Gleich(2, ModFinde25.intSpielstufe, "Spielstufe")
         Erwarte(Enumerable.Range(0, 24).All(Function(i) Quadrat(i).Image Is Abdeckung.PicNeutral.Image), "Quadrate in Spielstufe 2 nicht verdeckt")
         ' The first square of three sets a new target from its number.
         Klick(Quadrat(0))
+        Gleich("0", String.Join(",", F.LstPositionen.Items.Cast(Of String)()), "Gewählte Quadrate")
         Gleich(CStr(ModFinde25.intErgibtSumme), F.LblF.Text, "LblF")
         Dim intSummand = ModFinde25.intErgibtSumme - Zahl(0)
         Erwarte(intSummand >= 0 And intSummand <= 24 And intSummand <> Zahl(0), "Neue Summe " & ModFinde25.intErgibtSumme)
+    End Sub
+
+    ''' <summary>Chooses a covered square as a player does: its number shows.</summary>
+    Private Sub Waehle(intFeld As Integer, geklickt As HashSet(Of Integer))
+        Klick(Quadrat(intFeld))
+        geklickt.Add(intFeld)
+        Gleich(Zahl(intFeld).ToString(), ModFinde25.Anzeigen(intFeld).Text, $"Quadrat {intFeld} nimmt keinen Klick an")
+    End Sub
+
+    Sub SpielstufeZwei()
+        ' Level 2 played to its end from square 0 chosen above: the first square of three, then
+        ' a square whose number completes the new target where one is still covered, else any two.
+        Dim geklickt As New HashSet(Of Integer) From {0}
+        Dim texte As New List(Of String)
+        For runde = 1 To 2000
+            If F.CmdNeu.Enabled Then Exit For
+            Dim verdeckt = Enumerable.Range(0, 24).Where(Function(i) Quadrat(i).Image Is Abdeckung.PicNeutral.Image).ToList()
+            If F.LstPositionen.Items.Count = 0 Then Waehle(verdeckt(0), geklickt)
+            Dim intErstes = CInt(F.LstPositionen.Items(0))
+            verdeckt.Remove(intErstes)
+            Dim intPartner = Feld(CInt(F.LblF.Text) - Zahl(intErstes))
+            If verdeckt.Remove(intPartner) Then verdeckt.Insert(0, intPartner)
+            Waehle(verdeckt(0), geklickt)
+            Waehle(verdeckt(1), geklickt)
+            ' Level 2 takes many tries: the pause before the check is shortened.
+            F.Timer2.Interval = 1
+            texte.AddRange(Dialoge(Sub() WarteBis(Function() F.LstPositionen.Items.Count = 0)))
+        Next
+        Erwarte(texte.Count = 1 AndAlso texte(0).Contains("das Spiel erfolgreich beendet"), "Meldung: " & String.Join("|", texte))
+        Erwarte(F.CmdNeu.Enabled And F.CmdNeu.Text = "&Neues Spiel", "Neues Spiel nicht frei")
+        Dim gesperrt = Enumerable.Range(0, 24).Where(Function(i) Quadrat(i).Image Is Abdeckung.PicGesperrt.Image).ToList()
+        Erwarte(gesperrt.Count = 22 And gesperrt.All(AddressOf geklickt.Contains), "Gesperrt, doch nicht gewählt: " & String.Join(",", gesperrt.Except(geklickt)))
+        ' Neues Spiel starts level 1 again.
+        F.CmdNeu.PerformClick()
+        Erwarte(ModFinde25.intSpielstufe = 1 And F.LblF.Text = "25" And F.CmdVorschau.Enabled, "Neues Spiel beginnt nicht mit Spielstufe 1")
     End Sub
 
     Sub Informationen()

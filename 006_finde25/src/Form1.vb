@@ -24,6 +24,8 @@ Public Class Form1
         If CmdNeu.Text = "Spielstu&fe 2" Then
             intSpielstufe = 2
             CmdNeu.Enabled = False
+            ' Die nach Spielstufe 1 übrigen Klicks zählen nicht.
+            LstPositionen.Items.Clear()
             StarteSpielrunde_2()
             LblInfo.Text = "Spielstufe 2: Das erste Quadrat von dreien" & vbCrLf &
                 "legt jedes Mal eine neue Summe fest."

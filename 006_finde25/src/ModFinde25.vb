@@ -225,8 +225,6 @@ Module ModFinde25
                 Spielfelder.Item(i).Image = FrmAbdeckung.PicNeutral.Image
                 Anzeigen.Item(i).Text = ""
             Next
-            ' NeuerSummand can flag index 24, which is not a square, so that flag is cleared
-            ' as well.
             booBereitsGewaehlt(24) = False
         End With
     End Sub
@@ -249,19 +247,12 @@ Module ModFinde25
     End Sub
 
     ''' <summary>
-    ''' Besides returning the value, this sets booBereitsGewaehlt at that index.
-    ''' ProbeSummeBerechnen counts indices 0 to 23 of that array as found squares. It never
-    ''' returns once all 25 flags are set.
+    ''' Returns a summand from intTief to intHoch - 1. It is a value, not a square, so no
+    ''' square's flag in booBereitsGewaehlt is read or set.
     ''' </summary>
     Private Function NeuerSummand(ByVal intTief As Integer, ByVal intHoch As Integer) As Integer
         Dim intSummand As Integer
-        Do
-            intSummand = intRandom.Next(intTief, intHoch)
-            If Not booBereitsGewaehlt(intSummand) Then
-                booBereitsGewaehlt(intSummand) = True
-                Exit Do
-            End If
-        Loop
+        intSummand = intRandom.Next(intTief, intHoch)
         Return intSummand
     End Function
 End Module
