@@ -19,6 +19,11 @@ Module T005_Schiebespiel
         Return F.LstPositionen.Items.Cast(Of String)().Select(Function(s) CInt(s)).ToList()
     End Function
 
+    ''' <summary>With the empty cell last, only an even number of tile pairs out of order can be solved.</summary>
+    Private Function Loesbar(z As List(Of Integer)) As Boolean
+        Return Enumerable.Range(0, 8).Sum(Function(i) z.Skip(i + 1).Take(7 - i).Count(Function(n) n < z(i))) Mod 2 = 0
+    End Function
+
     Sub Start()
         F.Show()
         Erwarte(F.LblInfo.Text.StartsWith("Klicke auf >Neues Spiel<"), "Start-Text: " & F.LblInfo.Text)
@@ -40,6 +45,12 @@ Module T005_Schiebespiel
             Next
             Gleich(0, modSchieben.intVersuche, "Zähler")
             Erwarte(Not F.CmdNeuesSpiel.Enabled And Not F.MnuSpielNeues.Enabled, "Neues Spiel während des Spiels frei")
+        Next
+        ' Every start can be solved.
+        For intRunde = 1 To 20
+            F.CmdNeuesSpiel.Enabled = True
+            F.CmdNeuesSpiel.PerformClick()
+            Erwarte(Loesbar(Zellen()), "Nicht lösbar: " & String.Join(",", Zellen()))
         Next
     End Sub
 

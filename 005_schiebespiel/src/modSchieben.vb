@@ -26,6 +26,20 @@ Module modSchieben
                     a += 1
                 End If
             Loop While a < 8
+            ' With the empty square last, only an even number of tile pairs out of order can be
+            ' solved. An odd number is made even by swapping the first two tiles.
+            Dim intFehlstellungen As Integer = 0
+            For x As Integer = 0 To 6
+                For y As Integer = x + 1 To 7
+                    If Convert.ToInt32(.LstPositionen.Items(x)) > Convert.ToInt32(.LstPositionen.Items(y)) Then
+                        intFehlstellungen += 1
+                    End If
+                Next
+            Next
+            If intFehlstellungen Mod 2 = 1 Then
+                .LstPositionen.Items.Insert(2, .LstPositionen.Items(0))
+                .LstPositionen.Items.RemoveAt(0)
+            End If
             Dim b As Integer
             Dim c As Integer
             For b = 0 To .LstPositionen.Items.Count - 1
