@@ -73,6 +73,19 @@ Module T007_Caret
         Gleich("2", CStr(F.LstAsse.Items(0)), "Karo-Ablage")
         Gleich(intStapel, CInt(F.LstOffen.Items(20)), "Platz 20 vom Stapel")
         Gleich(intTalon, CInt(F.LstTalon.Items(0)), "Talon angerührt")
+        ' With Stapel and Talon empty the open cards close up; only the last card solves the game.
+        Lege(3, 5)
+        F.LstStapel.Items.Clear()
+        F.LstTalon.Items.Clear()
+        Klick(F.PictureBox5)
+        Gleich(20, F.LstOffen.Items.Count, "Offene Karten")
+        Erwarte(F.LblInfo.Text.EndsWith("wurde abgelegt."), "Meldung mit offenen Karten: " & F.LblInfo.Text)
+        F.LstOffen.Items.Clear()
+        F.LstOffen.Items.Add("4")
+        Klick(F.PictureBox0)
+        Gleich("4", CStr(F.LstAsse.Items(0)), "Karo-Ablage")
+        Gleich("Die Patience ist aufgegangen.", F.LblInfo.Text, "Meldung ohne offene Karten")
+        F.CmdNeu.PerformClick()
     End Sub
 
     Sub Talon()

@@ -292,7 +292,7 @@ Module ModCaret
     ''' </summary>
     Private Sub NurKartenZeichnen()
         ' Redraws the remaining open cards from position 0 and unlocks only those. Positions past
-        ' the end of LstOffen stay blank and locked.
+        ' the end of LstOffen stay blank and locked. The game is solved once no open card is left.
         Dim SpielFertig As Integer
         Dim intWert As Integer = 0
         With Form1
@@ -304,7 +304,7 @@ Module ModCaret
                 ZeichneKarte.Item(SpielFertig).Image = KartenNr.Item(intWert).Image
                 booGesperrt(SpielFertig) = False
             Next
-            .LblInfo.Text = "Die Patience ist aufgegangen."
+            If .LstOffen.Items.Count = 0 Then .LblInfo.Text = "Die Patience ist aufgegangen."
         End With
     End Sub
 
