@@ -100,6 +100,17 @@ Module T014_Begrifferaten
         Erwarte(texte.Count = 1 AndAlso texte(0).StartsWith("Diese Spielrunde ist beendet."), "Meldung: " & String.Join("|", texte))
         Erwarte(Not F.GroupBox2.Enabled And F.CmdBegriff.Enabled, "Nach der verlorenen Runde")
         Gleich("0", F.LblAktuell.Text, "Punkte der Runde")
+        ' Level 3 counts one picture a miss up to the sixth, then two, and loses at the tenth.
+        F.RadioButton3.Checked = True
+        Neuer()
+        Dim stufen As New List(Of Integer)
+        texte.Clear()
+        For Each b In Enumerable.Range(Asc("A"), 26).Select(Function(c) Chr(c)).Where(Function(c) Not Begriff.Contains(c)).Take(10)
+            texte.AddRange(Dialoge(Sub() Taste(b).PerformClick()))
+            stufen.Add(ModRaten.intFehlversuche)
+        Next
+        Gleich("1,2,3,4,5,6,8,10,12,14", String.Join(",", stufen), "Fehlversuche auf Stufe 3")
+        Erwarte(texte.Count = 1 AndAlso texte(0).StartsWith("Diese Spielrunde ist beendet."), "Meldung auf Stufe 3: " & String.Join("|", texte))
     End Sub
 
     Sub ZwanzigRunden()

@@ -208,7 +208,7 @@ Partial Class FrmHangMan
         ' 
         ' Pic15
         ' 
-        Pic15.Image = My.Resources.Resources.man_15
+        Pic15.Image = My.Resources.Resources.man_16
         Pic15.Location = New Point(911, 279)
         Pic15.Name = "Pic15"
         Pic15.Size = New Size(111, 200)

@@ -332,14 +332,15 @@ Module ModRaten
                 intPunkteAktuell = intPunkteAktuell - 5
                 .LblInfoPunkt.ForeColor = Color.Red
                 .LblInfoPunkt.Text = "Es werden 5 Punkte abgezogen."
-                ' Levels 1 and 2 add one picture per miss. At level 3, values 1 to 5 stay
-                ' unchanged, 6 to 12 rise by 2, and 0 or above 12 become 14, which ends the round.
+                ' Levels 1 and 2 add one picture per miss. At level 3, values 0 to 5 rise by 1,
+                ' 6 to 12 rise by 2, and above 12 become 14, which ends the round.
                 Select Case intSpielstufe
                     Case 1, 2
                         intFehlversuche = intFehlversuche + 1
                     Case 3
                         Select Case intFehlversuche
-                            Case 1 To 5 'Von 1 -5 abziehen
+                            Case 0 To 5 'Von 1 -5 abziehen
+                                intFehlversuche = intFehlversuche + 1
                             Case 6 To 12
                                 intFehlversuche = intFehlversuche + 2
                             Case Else
