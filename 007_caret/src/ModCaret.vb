@@ -1,5 +1,3 @@
-Imports caret.ModCaret
-
 ''' <summary>
 ''' Shared game state. Card numbers 1..52 are kept as strings in the form's list boxes and index
 ''' KartenNr directly; the aces are 13, 26, 39 and 52.
@@ -148,7 +146,6 @@ Module ModCaret
     Public Sub KarteAblegen(ByVal intNummer As Integer, ByVal intPosKarte As Integer)
         ' Moves card intNummer from open position intPosKarte onto its suit's pile only if its
         ' value is exactly one above the pile's top card. Otherwise it only reports the failure.
-        Dim strKarte As String
         Dim numKarte As Integer
         Dim strFarbe As String
         Dim intPos As Integer = 0
@@ -179,14 +176,12 @@ Module ModCaret
             End Select
             ' Ist das As schon abgelegt ?
             Dim intNummerAsFar As Integer
-            Dim strAs As String
             Dim numAs As Integer
             Dim strTextKarte As String
             ' LstAsse holds, per suit, the number of the card now on top of that pile. It starts
             ' as the ace.
             intNummerAsFar = .LstAsse.Items(intPosAbl)
             numAs = SpielKarten(intNummerAsFar).intWert
-            strAs = SpielKarten(intNummerAsFar).strName
             .Label2.Text = "Kartennummer :  " & intNummerAsFar & "   Kartenwert : " & numAs
 
             'Kartenwert erhöhen
@@ -205,13 +200,13 @@ Module ModCaret
                 .LstAsse.Items.Insert(intPosAbl, CStr(intNummer))
                 'Pruefung Stapelkarten vorhanden, wenn nein======================
                 If .LstOffen.Items.Count >= 21 Then
-                    Dim intNummerStapelRueck As String
-                    intNummerStapelRueck = .LstOffen.Items(20)
+                    Dim strNummerStapelRueck As String
+                    strNummerStapelRueck = .LstOffen.Items(20)
                     .LstOffen.Items.RemoveAt(intPosKarte)
                     ' If intPosKarte is 20 itself, the card is written back over its own spot and
                     ' then replaced by the refill.
-                    .LstOffen.Items.Insert(intPosKarte, intNummerStapelRueck)
-                    ZeichneKarte.Item(intPosKarte).Image = KartenNr.Item(intNummerStapelRueck).Image
+                    .LstOffen.Items.Insert(intPosKarte, strNummerStapelRueck)
+                    ZeichneKarte.Item(intPosKarte).Image = KartenNr.Item(strNummerStapelRueck).Image
                     'Pruefung Ende==================================================
                     Position20NeuBelegen()
                 Else
@@ -236,7 +231,6 @@ Module ModCaret
     Private Sub Position20NeuBelegen()
         ' Refills open position 20 after a card left it. It takes the last card of LstStapel first
         ' and the first card of LstTalon only after that.
-        Dim intWert As Integer
         Dim numKarte As Integer = 0
         With Form1
             ' With both piles empty, index 20 still holds a copy of the card moved into the freed
@@ -293,16 +287,16 @@ Module ModCaret
     Private Sub NurKartenZeichnen()
         ' Redraws the remaining open cards from position 0 and unlocks only those. Positions past
         ' the end of LstOffen stay blank and locked. The game is solved once no open card is left.
-        Dim SpielFertig As Integer
+        Dim intPos As Integer
         Dim intWert As Integer = 0
         With Form1
             'Ausblenden Pic Talon
             .PicTalon.Visible = False
             Call AlleKartenAusblenden()
-            For SpielFertig = 0 To .LstOffen.Items.Count - 1
-                intWert = Convert.ToInt32(.LstOffen.Items.Item(SpielFertig))
-                ZeichneKarte.Item(SpielFertig).Image = KartenNr.Item(intWert).Image
-                booGesperrt(SpielFertig) = False
+            For intPos = 0 To .LstOffen.Items.Count - 1
+                intWert = Convert.ToInt32(.LstOffen.Items.Item(intPos))
+                ZeichneKarte.Item(intPos).Image = KartenNr.Item(intWert).Image
+                booGesperrt(intPos) = False
             Next
             If .LstOffen.Items.Count = 0 Then .LblInfo.Text = "Die Patience ist aufgegangen."
         End With
