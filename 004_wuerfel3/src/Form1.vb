@@ -68,12 +68,12 @@ Public Class Form1
         Dim intZaehler As Integer
         ' Starts at 0 on every call and stays 0 only if Pic1 to Pic3 are all hidden, which
         ' disables rolling.
-        Dim intHasSpielt As Integer
+        Dim intImBecher As Integer
         For intZaehler = 1 To 3 ' für alle Würfel im Becher
-            If ZeichneWuerfel(intZaehler).Visible = True Then intHasSpielt = 1
+            If ZeichneWuerfel(intZaehler).Visible = True Then intImBecher = 1
         Next intZaehler
         LblInfo.Text = "" ' löschen
-        If intHasSpielt = 0 Then ' Wenn keine Würfel im Becher, dann deaktivieren
+        If intImBecher = 0 Then ' Wenn keine Würfel im Becher, dann deaktivieren
             CmdWuerfeln.Enabled = False
             LblInfo.Text = "Kein Würfel im Becher."
         Else
