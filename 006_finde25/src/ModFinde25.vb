@@ -251,8 +251,6 @@ Module ModFinde25
     ''' square's flag in booBereitsGewaehlt is read or set.
     ''' </summary>
     Private Function NeuerSummand(ByVal intTief As Integer, ByVal intHoch As Integer) As Integer
-        Dim intSummand As Integer
-        intSummand = intRandom.Next(intTief, intHoch)
-        Return intSummand
+        Return intRandom.Next(intTief, intHoch)
     End Function
 End Module
