@@ -153,13 +153,13 @@ Module ModRechenSudoku
     End Sub
 
     Public Sub ProbeSpielBeendet()
-        Dim Start As Boolean = True
+        Dim booAlleGefuellt As Boolean = True
         For i As Integer = 0 To 8
             ' Checks only that every label has text, not whether the entries are correct.
-            If Zahlen(i).Text = "" Then Start = False 'Frühzeitig beendet
+            If Zahlen(i).Text = "" Then booAlleGefuellt = False 'Frühzeitig beendet
         Next
         With Form1 'Form1 ist der Formularname aus der Projekteigenschaft
-            If Start Then
+            If booAlleGefuellt Then
                 .CmdRichtig.Enabled = True
                 .MnuSpiel_Richtig.Enabled = True
                 .LblInfo.ForeColor = Color.DarkGreen
