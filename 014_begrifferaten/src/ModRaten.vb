@@ -252,8 +252,7 @@ Module ModRaten
             Form1.GroupBox1.Enabled = False
             Form1.GroupBox2.Enabled = False
             'Punkte summieren
-            Dim b As Integer = CInt(.LblAktuell.Text)
-            intAllePunkte = intAllePunkte + b
+            intAllePunkte = intAllePunkte + CInt(.LblAktuell.Text)
             .LbLAlle.Text = intAllePunkte.ToString()
             'Punkte müssen auf Null gesetzt werden
             intPunkteAktuell = 0
@@ -380,7 +379,6 @@ Module ModRaten
     Private Sub ProbeIstDerSpielerTod()
         '**************************************************************************************
         With Form1
-            Dim resultat = MessageBoxButtons.OK
             'Wenn die Variable der FehlerPunkte = 14, dann ist der Spieler praktisch TOD.
             'Die Punkte der Spielrunden zu den Spielpunkten zuzählen
             Dim intTot As Integer = Convert.ToInt32(.LblAktuell.Text)
@@ -397,7 +395,7 @@ Module ModRaten
                 MessageBox.Show("Diese Spielrunde ist beendet." & vbCrLf &
                                 "Die Anzahl der zulässigen Fehlversuche ist erreicht!" & vbCrLf &
                                 Form1.TxtBegriff.Text & " wäre der Begriff gewesen.",
-                                "Begiffe raten", resultat,
+                                "Begiffe raten", MessageBoxButtons.OK,
                                 MessageBoxIcon.Error)
                 .LbLAlle.Text = CStr(intAllePunkte)
                 .LblAktuell.Text = "0"
