@@ -12,12 +12,12 @@ Public Class FrmAbout
 
     Private Sub CmdWeb_Click(sender As Object, e As EventArgs) Handles CmdWeb.Click
 
-        Dim srcfile As String
-        srcfile = "https://www.kursautor.example"
+        Dim url As String
+        url = "https://www.kursautor.example"
         Try ' eventuell auf einem Rechner kein Browser vorhanden
             ' UseShellExecute must be True on .NET for a URL to open in the default browser;
             ' without it Process.Start throws.
-            Dim startInfo As New ProcessStartInfo(srcfile) With {
+            Dim startInfo As New ProcessStartInfo(url) With {
                                    .UseShellExecute = True}
             Process.Start(startInfo)
 
